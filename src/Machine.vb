@@ -1137,6 +1137,9 @@ EyeStopped:
         ' In testing mode only the total changes. There is no display, coin animation or save,
         ' which lets the test loop run a million spins quickly.
         If TestingMode = False Then
+            ' Repaints of the reels still pending from the spin run first, as Panel1_Paint ends a
+            ' win display.
+            Application.DoEvents()
             lblWon.Text = FormatCurrency(TheWon, 0)
             lblWon.Visible = True
 

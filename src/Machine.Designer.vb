@@ -437,7 +437,7 @@ Partial Class Machine
         Me.lblWon.Font = New System.Drawing.Font("Britannic Bold", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblWon.Location = New System.Drawing.Point(122, 396)
         Me.lblWon.Name = "lblWon"
-        Me.lblWon.Size = New System.Drawing.Size(152, 28)
+        Me.lblWon.Size = New System.Drawing.Size(152, 36)
         Me.lblWon.TabIndex = 15
         Me.lblWon.TextAlign = System.Drawing.ContentAlignment.TopCenter
         Me.lblWon.Visible = False
@@ -688,7 +688,7 @@ Partial Class Machine
         'Machine
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(788, 606)
         Me.Controls.Add(Me.pctLock)

@@ -23,7 +23,6 @@ Public Class SplashScreen
     End Sub
 
     Private Sub SplashScreen_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        tmrClose.Enabled = False
         If ShowAbout = True Then
             ShowAbout = False
         Else

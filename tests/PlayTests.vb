@@ -107,7 +107,6 @@ Public Class PlayTests
                      Drag(form) : Drag(form)
                      Raise(form, "PctLock_Click")
                      Assert.Equal(Color(SlotMachine.My.Resources.LockClosed), Color(form.pctLock.Image))
-                     TestingMode = True
                      SeedFor(form, False)
                      TestingMode = True
                      Raise(form, "pctArm_Click")

@@ -71,6 +71,8 @@ Public Class Machine
         ' This runs before the setup below, which reads FrameStyle, OptionsVisible, SoundIsOn,
         ' SlotDifficulty and TheTotal.
         LoadPreferences()
+        ' Mono places a CenterScreen form again after Load; Manual keeps the loaded place.
+        Me.StartPosition = FormStartPosition.Manual
 
         If ShowSplash = True Then
             ' The designer starts the form at Opacity 0. It is raised at the end of Load only when

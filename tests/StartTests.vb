@@ -8,7 +8,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartLoadsThePreferencesAndShowsTheMachine()
         Game.Run(Sub()
-                     NewPrefs("Show Splash Screen: False", "User Total: 57", "User Style: Patriotic", "Times Played: 4", "User Options: True", "User Odds: 5")
+                     NewPrefs("Show Splash Screen: False", "User Total: 57", "User Style: Patriotic", "Times Played: 4", "User Options: True", "User Odds: 5", "Frame Top: 50", "Frame Left: 100")
                      Dim form As Machine = Start()
                      Assert.Same(SlotMachine.My.MyProject.Forms.Machine, form)
                      Assert.Equal("Total: $57", form.lblTotal.Text)
@@ -17,6 +17,8 @@ Public Class StartTests
                      Assert.Equal(800, form.Width)
                      Assert.Equal(5, SlotDifficulty)
                      Assert.Equal(1.0, form.Opacity)
+                     Assert.Equal(50, form.Top)
+                     Assert.Equal(100, form.Left)
                      form.Dispose()
                  End Sub)
     End Sub

@@ -705,6 +705,7 @@ Public Class Machine
                 pctCoin.Visible = False
                 PlayASound("coindrop")
             Else
+                MyMouseDown = False
                 pctCoin.Visible = False
             End If
         End With

@@ -3,7 +3,7 @@
 ''' </summary>
 Module Module1
 
-  Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+  Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
   ''' <summary>
   ''' Array bounds are upper indexes, so this holds 12 images and SlotOdds holds 50 rows by 6
@@ -217,6 +217,7 @@ Module Module1
         FileClose(1)
       End If
     Catch ex As Exception
+      FileClose(1)
       MsgBox("Unable to load preferences file.", , "Slot Machine Error!")
     End Try
   End Sub

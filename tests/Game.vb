@@ -55,12 +55,12 @@ Module Game
         form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {form, If(e, EventArgs.Empty)})
     End Sub
 
-    ''' <summary>Drags a coin from the tray onto the slot, with the real cursor.</summary>
-    Public Sub Drag(ByVal form As Machine)
-        Dim box As Panel = form.PanelCoinPickup
+    ''' <summary>Drags a coin from the tray (or the given box) onto the slot (or the given box), with the real cursor.</summary>
+    Public Sub Drag(ByVal form As Machine, Optional ByVal from As Panel = Nothing, Optional ByVal onto As Panel = Nothing)
+        Dim box As Panel = If(from, form.PanelCoinPickup)
         Cursor.Position = form.Location + New Size(box.Left + box.Width \ 2, box.Top + 20 + box.Height \ 2)
         Raise(form, "pctFrame_MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        box = form.PanelCoinDrop
+        box = If(onto, form.PanelCoinDrop)
         Cursor.Position = form.Location + New Size(box.Left + box.Width \ 2, box.Top + 20 + box.Height \ 2)
         Raise(form, "pctFrame_MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub

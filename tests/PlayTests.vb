@@ -32,6 +32,10 @@ Public Class PlayTests
         Game.Run(Sub()
                      NewPrefs("User Total: 5")
                      Dim form As Machine = Start()
+                     ' A coin let go outside the slot, then a plain click on the slot: no bet.
+                     Drag(form, onto:=form.PanelCoinPickup)
+                     Drag(form, from:=form.PanelCoinDrop)
+                     Assert.Equal(0, TheBet)
                      Drag(form) : Drag(form) : Drag(form)
                      Assert.Equal(3, TheBet)
                      Assert.Equal(2L, TheTotal)

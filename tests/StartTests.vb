@@ -23,6 +23,22 @@ Public Class StartTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnUnreadablePreferencesLineIsReportedAndTheNextSaveWritesTheFile()
+        Game.Run(Sub()
+                     NewPrefs("Show Splash Screen: False", "User Total: 57", "User Odds: five")
+                     Dim loaded = Answer("OK")
+                     Dim form As Machine = Start()
+                     Assert.Equal("Unable to load preferences file.", loaded())
+                     Assert.Equal("Total: $57", form.lblTotal.Text)
+                     Dim saved = Answer("OK")
+                     SavePreferences()
+                     Assert.Null(saved())
+                     Assert.Contains("User Odds: 3", Prefs())
+                     form.Dispose()
+                 End Sub)
+    End Sub
+
     <Theory>
     <InlineData("exit")>
     <InlineData("close")>

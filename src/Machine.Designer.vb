@@ -37,10 +37,10 @@ Partial Class Machine
         Me.ShowOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HideOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.Borrow10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.Borrow20ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ShowABigWinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ShowAllStatiistcsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowAllStatisticsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutSlotMachineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -206,7 +206,7 @@ Partial Class Machine
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowOptionsToolStripMenuItem, Me.HideOptionsToolStripMenuItem, Me.ToolStripSeparator1, Me.Borrow10ToolStripMenuItem, Me.ToolStripSeparator2, Me.ShowABigWinToolStripMenuItem, Me.ShowAllStatiistcsToolStripMenuItem, Me.ToolStripSeparator3, Me.ResetPreferencesToolStripMenuItem})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowOptionsToolStripMenuItem, Me.HideOptionsToolStripMenuItem, Me.ToolStripSeparator1, Me.Borrow20ToolStripMenuItem, Me.ToolStripSeparator2, Me.ShowABigWinToolStripMenuItem, Me.ShowAllStatisticsToolStripMenuItem, Me.ToolStripSeparator3, Me.ResetPreferencesToolStripMenuItem})
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(56, 20)
         Me.OptionsToolStripMenuItem.Text = "&Options"
@@ -228,11 +228,11 @@ Partial Class Machine
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(171, 6)
         '
-        'Borrow10ToolStripMenuItem
+        'Borrow20ToolStripMenuItem
         '
-        Me.Borrow10ToolStripMenuItem.Name = "Borrow10ToolStripMenuItem"
-        Me.Borrow10ToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.Borrow10ToolStripMenuItem.Text = "&Borrow $20"
+        Me.Borrow20ToolStripMenuItem.Name = "Borrow20ToolStripMenuItem"
+        Me.Borrow20ToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.Borrow20ToolStripMenuItem.Text = "&Borrow $20"
         '
         'ToolStripSeparator2
         '
@@ -245,11 +245,11 @@ Partial Class Machine
         Me.ShowABigWinToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
         Me.ShowABigWinToolStripMenuItem.Text = "Show a jackpot"
         '
-        'ShowAllStatiistcsToolStripMenuItem
+        'ShowAllStatisticsToolStripMenuItem
         '
-        Me.ShowAllStatiistcsToolStripMenuItem.Name = "ShowAllStatiistcsToolStripMenuItem"
-        Me.ShowAllStatiistcsToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.ShowAllStatiistcsToolStripMenuItem.Text = "Show st&atistics"
+        Me.ShowAllStatisticsToolStripMenuItem.Name = "ShowAllStatisticsToolStripMenuItem"
+        Me.ShowAllStatisticsToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.ShowAllStatisticsToolStripMenuItem.Text = "Show st&atistics"
         '
         'HelpToolStripMenuItem
         '
@@ -790,7 +790,7 @@ Partial Class Machine
     Friend WithEvents pctStyle As System.Windows.Forms.PictureBox
     Friend WithEvents lblStyleUSA As System.Windows.Forms.Label
     Friend WithEvents lblStyleBeach As System.Windows.Forms.Label
-    Friend WithEvents Borrow10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Borrow20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblBet As System.Windows.Forms.Label
     Friend WithEvents lblWon As System.Windows.Forms.Label
     Friend WithEvents lblTotal As System.Windows.Forms.Label
@@ -812,7 +812,7 @@ Partial Class Machine
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents pctWinTropical2 As System.Windows.Forms.PictureBox
     Friend WithEvents ShowABigWinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShowAllStatiistcsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowAllStatisticsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents lblOdds5 As System.Windows.Forms.Label

@@ -7,7 +7,7 @@ Public Class Machine
     ''' </summary>
     Private Sub TestButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestButton.Click
         Dim SpinCount As Int32
-        Dim IcounT As Int16
+        Dim OddsLevel As Int16
 
 
         TestingMode = True
@@ -16,15 +16,15 @@ Public Class Machine
 
         ' The range covers level 5 only. TheTotal and SlotDifficulty are reset on each pass, so
         ' widening the range samples more levels.
-        For IcounT = 5 To 5
+        For OddsLevel = 5 To 5
 
-            TestButton.Text = CStr(IcounT)
+            TestButton.Text = CStr(OddsLevel)
             TestButton.Refresh()
 
             TheTotal = 3000000
-            SlotDifficulty = IcounT
+            SlotDifficulty = OddsLevel
 
-            lblTotal.Text = CStr(IcounT) & " / 0"
+            lblTotal.Text = CStr(OddsLevel) & " / 0"
             lblTotal.Refresh()
 
             For SpinCount = 1 To 250000
@@ -33,31 +33,31 @@ Public Class Machine
             ' DoEvents between blocks of 250,000 spins keeps the window responsive while the label
             ' shows progress.
             Application.DoEvents()
-            lblTotal.Text = CStr(IcounT) & " / 250,000"
+            lblTotal.Text = CStr(OddsLevel) & " / 250,000"
             lblTotal.Refresh()
 
             For SpinCount = 1 To 250000
                 SpinWheels()
             Next SpinCount
             Application.DoEvents()
-            lblTotal.Text = CStr(IcounT) & " / 500,000"
+            lblTotal.Text = CStr(OddsLevel) & " / 500,000"
             lblTotal.Refresh()
 
             For SpinCount = 1 To 250000
                 SpinWheels()
             Next SpinCount
             Application.DoEvents()
-            lblTotal.Text = CStr(IcounT) & " / 750,000"
+            lblTotal.Text = CStr(OddsLevel) & " / 750,000"
             lblTotal.Refresh()
 
             For SpinCount = 1 To 250000
                 SpinWheels()
             Next SpinCount
             Application.DoEvents()
-            lblTotal.Text = CStr(IcounT) & " / 1,000,000"
+            lblTotal.Text = CStr(OddsLevel) & " / 1,000,000"
             lblTotal.Refresh()
 
-        Next IcounT
+        Next OddsLevel
 
         Beep()
 
@@ -158,9 +158,9 @@ Public Class Machine
         lblTotal.Text = "Total: " & FormatCurrency(TheTotal, 0)
 
         If TheTotal < 1 Then
-            Borrow10ToolStripMenuItem.Enabled = True
+            Borrow20ToolStripMenuItem.Enabled = True
         Else
-            Borrow10ToolStripMenuItem.Enabled = False
+            Borrow20ToolStripMenuItem.Enabled = False
         End If
 
         Arm(0) = My.Resources.Arm01
@@ -697,7 +697,7 @@ Public Class Machine
                 TheTotal = TheTotal - 1
                 ' Reaching 0 enables the borrow item and shows the empty tray.
                 If TheTotal < 1 Then
-                    Borrow10ToolStripMenuItem.Enabled = True
+                    Borrow20ToolStripMenuItem.Enabled = True
                     pctNoCoins.Visible = True
                 End If
                 lblWon.Text = "Won: $0"
@@ -1122,7 +1122,7 @@ EyeStopped:
 
         If TheTotal = 0 Then
             pctNoCoins.Visible = True
-            Borrow10ToolStripMenuItem.Enabled = True
+            Borrow20ToolStripMenuItem.Enabled = True
         End If
 
     End Sub
@@ -1666,7 +1666,7 @@ EyeStopped:
 
     End Sub
 
-    Private Sub Borrow10ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Borrow10ToolStripMenuItem.Click
+    Private Sub Borrow20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Borrow20ToolStripMenuItem.Click
 
         ' The total is set to 20 rather than added to; the item is enabled only once the total is
         ' below 1.
@@ -1675,7 +1675,7 @@ EyeStopped:
         lblTotal.Text = "Total: " & FormatCurrency(TheTotal, 0)
 
         pctNoCoins.Visible = False
-        Borrow10ToolStripMenuItem.Enabled = False
+        Borrow20ToolStripMenuItem.Enabled = False
 
         ' AddaCoin only animates and plays sound; the total was already set above.
         AddaCoin(20)
@@ -1733,7 +1733,7 @@ EyeStopped:
 
     End Sub
 
-    Private Sub ShowAllStatiistcsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowAllStatiistcsToolStripMenuItem.Click
+    Private Sub ShowAllStatisticsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowAllStatisticsToolStripMenuItem.Click
         Dim MyStr As String
 
         MyStr = ""
@@ -1787,11 +1787,11 @@ EyeStopped:
     End Sub
 
     Private Sub ResetPreferencesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetPreferencesToolStripMenuItem.Click
-        Dim ari As Integer
+        Dim Reply As Integer
 
-        ari = MsgBox("Are you sure you wish to reset the Slot Machine to factory settings? This will reset your current money total, preferences, and all statistics.", MsgBoxStyle.YesNo, "Slot Machine")
+        Reply = MsgBox("Are you sure you wish to reset the Slot Machine to factory settings? This will reset your current money total, preferences, and all statistics.", MsgBoxStyle.YesNo, "Slot Machine")
 
-        If ari = vbYes Then
+        If Reply = vbYes Then
             Try
                 ' The file is deleted only if it exists. Any failure is reported, and the reset
                 ' continues.

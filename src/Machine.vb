@@ -591,11 +591,6 @@ Public Class Machine
 
         ' Whatever is playing is stopped so the new sound starts at once.
         My.Computer.Audio.Stop()
-        My.Computer.Audio.Stop()
-        My.Computer.Audio.Stop()
-        My.Computer.Audio.Stop()
-        My.Computer.Audio.Stop()
-        My.Computer.Audio.Stop()
 
         ' Uppercasing makes names case-insensitive, since callers pass forms such as "coindrop",
         ' "Handle" and "WheelStop". A name not listed plays nothing.
@@ -1009,11 +1004,9 @@ EyeStopped:
             For Iconcount = 1 To 10
 
                 If FrameStyle = "Tropical" Then
-                    Slot1.Image = Slot1.Image
                     Slot2.Image = SlotIconTropical(Int(Rnd() * 10))
                     Slot3.Image = SlotIconTropical(Int(Rnd() * 10))
                 Else
-                    Slot1.Image = Slot1.Image
                     Slot2.Image = SlotIconUSA(Int(Rnd() * 10))
                     Slot3.Image = SlotIconUSA(Int(Rnd() * 10))
                 End If
@@ -1047,12 +1040,8 @@ EyeStopped:
             For Iconcount = 1 To 10
 
                 If FrameStyle = "Tropical" Then
-                    Slot1.Image = Slot1.Image
-                    Slot2.Image = Slot2.Image
                     Slot3.Image = SlotIconTropical(Int(Rnd() * 10))
                 Else
-                    Slot1.Image = Slot1.Image
-                    Slot2.Image = Slot2.Image
                     Slot3.Image = SlotIconUSA(Int(Rnd() * 10))
                 End If
                 Slot3.Top = -60

@@ -51,13 +51,10 @@ Module Module1
 
   'save all variables to the preferences file in the application data folder
   Public Sub SavePreferences()
-    Dim PrefsDirectory As String
-
     Try
       ' Dir returns an empty string when the folder is absent. If it cannot be created, nothing is
       ' saved.
-      PrefsDirectory = Dir(PrefsFolder, FileAttribute.Directory)
-      If PrefsDirectory = "" Then
+      If Dir(PrefsFolder, FileAttribute.Directory) = "" Then
         MkDir(PrefsFolder)
       End If
     Catch ex As Exception
@@ -65,12 +62,8 @@ Module Module1
       Exit Sub
     End Try
     Try
-      Dim PrefsFileCheck As String
-
-      PrefsFileCheck = Dir(PrefsFile, FileAttribute.Normal)
-
       ' The old file is removed, so the file holds only the lines written below.
-      If PrefsFileCheck <> "" Then
+      If Dir(PrefsFile, FileAttribute.Normal) <> "" Then
         Kill(PrefsFile)
       End If
 
@@ -112,7 +105,6 @@ Module Module1
     Dim TheValue As String
     Dim TheLine As String
 
-    Machine.Top = Machine.Top
     Machine.Left = Machine.Left + 162
 
     ' Defaults are set before reading, so a missing file, a missing key or a failed line leaves
@@ -138,11 +130,8 @@ Module Module1
     SlotDifficulty = 3
     OptionsVisible = False
 
-    Dim PrefsDirectory As String
-
     Try
-      PrefsDirectory = Dir(PrefsFolder, FileAttribute.Directory)
-      If PrefsDirectory = "" Then
+      If Dir(PrefsFolder, FileAttribute.Directory) = "" Then
         MkDir(PrefsFolder)
       End If
     Catch ex As Exception
@@ -151,11 +140,7 @@ Module Module1
     End Try
 
     Try
-      Dim PrefsFileCheck As String
-
-      PrefsFileCheck = Dir(PrefsFile, FileAttribute.Normal)
-
-      If PrefsFileCheck <> "" Then
+      If Dir(PrefsFile, FileAttribute.Normal) <> "" Then
         FileOpen(1, PrefsFile, OpenMode.Input)
         Do While Not EOF(1)
           TheLine = LineInput(1)
@@ -205,7 +190,7 @@ Module Module1
             Case "User Total"
               TheTotal = CLng(TheValue)
             Case "User Style"
-              FrameStyle = CStr(TheValue)
+              FrameStyle = TheValue
             Case "User Sound"
               SoundIsOn = Boolean.Parse(TheValue)
             Case "User Odds"
